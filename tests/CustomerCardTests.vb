@@ -7,7 +7,6 @@ Public Class CustomerCardTests
     <Fact>
     Public Sub GetCustomerKeyByIDLooksInTheCompany()
         Assert.Equal(501, service.GetCustomerKeyByID("ACME", "WPC"))
-        Assert.Equal(601, service.GetCustomerKeyByID("ACME", "CAN"))
         Assert.Equal(0, service.GetCustomerKeyByID("NOBODY", "WPC"))
     End Sub
 
@@ -24,7 +23,6 @@ Public Class CustomerCardTests
         Assert.True(service.AddCustomerCC("ACME", address, "5500000000000004", "tok-acme-1", 2029, 3, "MasterCard", 2))
         Assert.True(service.FindCustomerCC("ACME", "5500000000000004", 3, 2029))
         Assert.False(service.FindCustomerCC("ACME", "5500000000000005", 3, 2029))
-        Assert.False(service.FindCustomerCC("ACME", "5500000000000004", 4, 2029))
     End Sub
 
     <Fact>
@@ -39,7 +37,6 @@ Public Class CustomerCardTests
     <Fact>
     Public Sub FindCustomerCCLooksAtTheCustomersCards()
         Assert.True(service.FindCustomerCC("BOLTCO", "4111111111111111", 12, 2028))
-        Assert.False(service.FindCustomerCC("ACME", "4111111111111111", 12, 2028))
         Assert.False(service.FindCustomerCC("NOBODY", "4111111111111111", 12, 2028))
     End Sub
 

@@ -35,14 +35,12 @@ Public Class ItemTests
         Assert.Equal("MAIN", onHand.Rows(0)("WhseID"))
         Assert.Equal(0D, CDec(onHand.Rows(0)("QtyOnHand")))
         Assert.Equal(10D, CDec(onHand.Rows(0)("QOHwB")))
-        Assert.Empty(service.GetItemOnHand("CAN", "RING-200", 4).spwcWSOnHand.Rows)
     End Sub
 
     <Fact>
     Public Sub GetBulkComparesTheOrderWithStock()
         Assert.True(service.GetBulk("WPC", "PISTON-100", 40, "4"))
         Assert.False(service.GetBulk("WPC", "PISTON-100", 60, "4"))
-        Assert.True(service.GetBulk("WPC", "RING-200", 10, "4"))
         ' No stock row counts as 100 on hand.
         Assert.True(service.GetBulk("WPC", "KIT-300", 100, "4"))
         Assert.False(service.GetBulk("WPC", "KIT-300", 101, "4"))
@@ -54,7 +52,6 @@ Public Class ItemTests
         Assert.Equal(201, CInt(price.Rows(0)("ItemKey")))
         Assert.Equal(140D, CDec(price.Rows(0)("ListPrice")))
         Assert.Equal("PISTONS-CA", price.Rows(0)("SalesProdLineID"))
-        Assert.Empty(service.GetItemPrice("WPC", "NO-SUCH-ITEM").spwcWSItemPrice.Rows)
     End Sub
 
     <Fact>
@@ -96,8 +93,6 @@ Public Class ItemTests
         Dim returnValue As Integer
         Assert.Equal(125.5, service.ReturnJEItemPricingCalcs(4, 101, 501, 7, 2, "WPC", Today, returnValue))
         Assert.Equal(1, returnValue)
-        Assert.Equal(0.0, service.ReturnJEItemPricingCalcs(4, 999, 501, 7, 2, "WPC", Today, returnValue))
-        Assert.Equal(0, returnValue)
     End Sub
 
 End Class

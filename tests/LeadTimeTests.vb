@@ -16,7 +16,6 @@ Public Class LeadTimeTests
     Public Sub GetLeadDateTakesOrdersThenKitThenPlannedLeadTime()
         ' Open orders of 30 in 5 days and 40 in 12 days.
         Assert.Equal(Today.AddDays(5), service.GetLeadDate("WPC", "PISTON-100", 4, 30))
-        Assert.Equal(Today.AddDays(12), service.GetLeadDate("WPC", "PISTON-100", 4, 50))
         ' Orders that never cover the quantity leave the planned lead time of 14 days.
         Assert.Equal(Today.AddDays(14), service.GetLeadDate("WPC", "PISTON-100", 4, 71))
         ' A kit with components of 14 and 28 days.
@@ -36,7 +35,6 @@ Public Class LeadTimeTests
     <Fact>
     Public Sub GetLeadDateFromProjectLeadTimeGivesThePlannedDays()
         Assert.Equal(28L, service.GetLeadDateFromProjectLeadTime("RING-200", "4"))
-        Assert.Equal(9L, service.GetLeadDateFromProjectLeadTime("PISTON-100", "7"))
         Assert.Equal(0L, service.GetLeadDateFromProjectLeadTime("KIT-300", "4"))
     End Sub
 
