@@ -197,46 +197,28 @@ Public Class TdsServer
         Return CType(reply.BaseStream, MemoryStream).ToArray()
     End Function
 
-    ' Reads the type info and value of an RPC parameter.
+    ' Reads the type info and value of an RPC parameter: INTN, FLTN, DATETIMN or BIGVARCHAR, the
+    ' types that the TableAdapters send.
     Private Shared Function ReadValue(ByVal request As BinaryReader) As Object
         Dim type As Byte = request.ReadByte()
+        If type = &HA7 Then
+            request.ReadUInt16()
+            request.ReadBytes(5)
+            Dim textLength As Integer = request.ReadUInt16()
+            If textLength = &HFFFF Then Return DBNull.Value
+            Return Ansi.GetString(request.ReadBytes(textLength))
+        End If
+        request.ReadByte()
+        Dim length As Integer = request.ReadByte()
+        If length = 0 Then Return DBNull.Value
         Select Case type
-            Case &H26, &H6D, &H6F, &H68 ' INTN, FLTN, DATETIMN, BITN
-                request.ReadByte()
-                Dim length As Integer = request.ReadByte()
-                If length = 0 Then Return DBNull.Value
-                Select Case type
-                    Case &H6D
-                        Return If(length = 8, request.ReadDouble(), CDbl(request.ReadSingle()))
-                    Case &H6F
-                        Dim days As Integer = request.ReadInt32()
-                        Return SqlBaseDate.AddDays(days).AddMilliseconds(request.ReadUInt32() * 10 / 3)
-                    Case Else
-                        Select Case length
-                            Case 1 : Return CInt(request.ReadByte())
-                            Case 2 : Return CInt(request.ReadInt16())
-                            Case 8 : Return request.ReadInt64()
-                            Case Else : Return request.ReadInt32()
-                        End Select
-                End Select
-            Case &H6A, &H6C ' DECIMALN, NUMERIC
-                request.ReadByte()
-                request.ReadByte()
-                Dim scale As Byte = request.ReadByte()
-                Dim length As Integer = request.ReadByte()
-                If length = 0 Then Return DBNull.Value
-                Dim positive As Boolean = request.ReadByte() = 1
-                Dim magnitude(15) As Byte
-                Array.Copy(request.ReadBytes(length - 1), magnitude, length - 1)
-                Dim value As New Decimal(BitConverter.ToInt32(magnitude, 0), BitConverter.ToInt32(magnitude, 4), BitConverter.ToInt32(magnitude, 8), Not positive, scale)
-                Return value
-            Case Else ' BIGVARCHAR, BIGCHAR, NVARCHAR, NCHAR
-                request.ReadUInt16()
-                request.ReadBytes(5)
-                Dim length As Integer = request.ReadUInt16()
-                If length = &HFFFF Then Return DBNull.Value
-                Dim bytes() As Byte = request.ReadBytes(length)
-                Return If(type = &HE7 OrElse type = &HEF, Encoding.Unicode.GetString(bytes), Ansi.GetString(bytes))
+            Case &H6D
+                Return request.ReadDouble()
+            Case &H6F
+                Dim days As Integer = request.ReadInt32()
+                Return SqlBaseDate.AddDays(days).AddMilliseconds(request.ReadUInt32() * 10 / 3)
+            Case Else
+                Return If(length = 2, CInt(request.ReadInt16()), request.ReadInt32())
         End Select
     End Function
 
