@@ -216,8 +216,7 @@ Public Class Mas500Service
     End Function
 
     ''' <summary>
-    ''' Both "no customer row" and a failed query come back as 0, because Nothing converts to 0 as
-    ''' an Integer.
+    ''' "No customer row" comes back as 0. A failed query is thrown on to the caller.
     ''' </summary>
     Function GetCustomerKeyByID(ByVal CustomerID As String, ByVal CompanyID As String) As Integer
 
@@ -237,7 +236,7 @@ Public Class Mas500Service
 
             Return CustKey
         Catch ex As Exception
-            Return CustKey
+            Throw
         End Try
 
     End Function
@@ -245,8 +244,9 @@ Public Class Mas500Service
 
     ''' <summary>
     ''' The company is fixed rather than passed in. The key given to the card procedure is the
-    ''' caller's Addrkey, not a value returned by the address procedure. When that key is 0 the
-    ''' address procedure has already run, but no card is stored. Any exception gives False.
+    ''' caller's Addrkey, not a value returned by the address procedure. When that key or the
+    ''' customer key is 0 the address procedure has already run, but no card is stored. Any exception
+    ''' gives False.
     ''' </summary>
     Function AddCustomerCC(ByVal MAS_ID As String, ByVal Address As Mas500wcf.Classes.CustomerCC.Address, ByVal CCNum As String, ByVal token As String, ByVal Exp_year As Integer, ByVal Exp_Month As Integer, ByVal CCType As String, ByVal MASCCTypeID As Integer) As Boolean
 
@@ -266,12 +266,11 @@ Public Class Mas500Service
             Customeraddress.StateID = Address.StateID
             Customeraddress.Addrkey = Address.Addrkey
 
-            ' A customer that is not found yields 0 here, and that 0 is still passed to the card
-            ' procedure.
+            ' A customer that is not found yields 0 here, and then no card is stored.
             Dim custid = GetCustomerKeyByID(MAS_ID, CompanyID)
             taAddress.Fill(ds.spwcAddCustAddress_ToMAS500, Customeraddress.AddressLine1, Customeraddress.AddrName, Customeraddress.City, Customeraddress.CountryID, Customeraddress.PostalCode, Customeraddress.StateID, Customeraddress.Addrkey)
             CustKey = Customeraddress.Addrkey
-            If CustKey = 0 Then
+            If CustKey = 0 OrElse custid = 0 Then
                 Return False
             Else
                 taCredit.Fill(ds.spwcAddCredit_ToMAS500, CCType, CustKey, custid, Exp_Month, Exp_year, CCNum, token, MASCCTypeID)
@@ -451,7 +450,7 @@ Public Class Mas500Service
 
         Dim dtr As Data.DataRow
         Dim LeadTime As Long
-        LeadTime = 0
+        LeadTime = -8
         Dim ds As New MASDataSet
         Dim ta As New MASDataSetTableAdapters.spwcWSOnOrderTableAdapter
         Dim QtyOnOrder As Integer = 0
@@ -470,7 +469,6 @@ Public Class Mas500Service
                         If LeadTime > 0 Then Exit For
                     Else
                         OrderQty = OrderQty - QtyOnOrder
-                        LeadTime = -8
                     End If
                 Next
             Else

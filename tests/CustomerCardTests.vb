@@ -26,12 +26,15 @@ Public Class CustomerCardTests
     End Sub
 
     <Fact>
-    Public Sub AddCustomerCCWithoutAddressKeyStoresNoCard()
+    Public Sub AddCustomerCCWithoutAddressKeyOrCustomerStoresNoCard()
         Dim address As New Classes.CustomerCC.Address()
         address.AddressLine1 = "9 Anvil Road"
         address.Addrkey = 0
         Assert.False(service.AddCustomerCC("ACME", address, "6011000000000004", "tok-acme-2", 2029, 3, "Discover", 3))
         Assert.False(service.FindCustomerCC("ACME", "6011000000000004", 3, 2029))
+        address.Addrkey = 9102
+        Assert.False(service.AddCustomerCC("NOBODY", address, "6011000000000012", "tok-nobody-1", 2029, 4, "Discover", 3))
+        Assert.False(service.FindCustomerCC("NOBODY", "6011000000000012", 4, 2029))
     End Sub
 
     <Fact>
