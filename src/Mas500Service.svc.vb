@@ -253,7 +253,7 @@ Public Class Mas500Service
         Dim ds As New MASDataSet
         Dim taAddress As New MASDataSetTableAdapters.spwcAddCustAddress_ToMAS500TableAdapter
         Dim taCredit As New MASDataSetTableAdapters.spwcAddCredit_ToMAS500TableAdapter
-        Dim CustKey As Integer = 0
+        Dim AddrKey As Integer = 0
         Dim CompanyID As String = "WPC"
         Try
 
@@ -267,13 +267,13 @@ Public Class Mas500Service
             Customeraddress.Addrkey = Address.Addrkey
 
             ' A customer that is not found yields 0 here, and then no card is stored.
-            Dim custid = GetCustomerKeyByID(MAS_ID, CompanyID)
+            Dim CustKey = GetCustomerKeyByID(MAS_ID, CompanyID)
             taAddress.Fill(ds.spwcAddCustAddress_ToMAS500, Customeraddress.AddressLine1, Customeraddress.AddrName, Customeraddress.City, Customeraddress.CountryID, Customeraddress.PostalCode, Customeraddress.StateID, Customeraddress.Addrkey)
-            CustKey = Customeraddress.Addrkey
-            If CustKey = 0 OrElse custid = 0 Then
+            AddrKey = Customeraddress.Addrkey
+            If AddrKey = 0 OrElse CustKey = 0 Then
                 Return False
             Else
-                taCredit.Fill(ds.spwcAddCredit_ToMAS500, CCType, CustKey, custid, Exp_Month, Exp_year, CCNum, token, MASCCTypeID)
+                taCredit.Fill(ds.spwcAddCredit_ToMAS500, CCType, AddrKey, CustKey, Exp_Month, Exp_year, CCNum, token, MASCCTypeID)
             End If
             Return True
 
