@@ -178,7 +178,7 @@ Public Class Mas500Service
                 dtItems = GetInventoryLevelforItem(sCompanyID, sItemID, iWarehouse, iQty)
                 If dtItems.Tables("InventoryItem").Rows.Count > 0 Then
                     oItemRow = dt.NewRow
-                    oItemRow("ItemID") = Convert.ToString(sItemID)
+                    oItemRow("ItemID") = sItemID
                     oItemRow("Qty") = Convert.ToString(iQty)
                     oItemRow("QtyOnHand") = Convert.ToInt32(dtItems.Tables("InventoryItem").Rows(0)("QtyOnHand"))
                     oItemRow("QtyOnHandWithBulk") = Convert.ToInt32(dtItems.Tables("InventoryItem").Rows(0)("QtyOnHandWithBulk"))
@@ -224,7 +224,6 @@ Public Class Mas500Service
         Dim ds As New MASDataSet
         Dim ta As New MASDataSetTableAdapters.spwcGetCustKeyTableAdapter
         Dim CustKey
-        CustKey = Nothing
 
         Try
             ta.Fill(ds.spwcGetCustKey, CustomerID, CompanyID)
@@ -360,8 +359,7 @@ Public Class Mas500Service
 
         End Try
 
-        GetLeadDate = LeadDate
-        Return GetLeadDate
+        Return LeadDate
 
     End Function
 
@@ -506,7 +504,6 @@ Public Class Mas500Service
     Function GetBulk(ByVal CompanyID As String, ByVal ItemID As String, ByVal OrderQty As Long, ByVal WarehouseID As String) As Boolean Implements IMas500Service.GetBulk
         Dim OHwb As Integer = 0
         Dim QOH As Integer = 0
-        Dim ds As New MASDataSet
         Dim dsOnHand As New MASDataSet
         Try
             dsOnHand = GetItemOnHand(CompanyID, ItemID, WarehouseID)
